@@ -43,3 +43,10 @@ Public Class SettingsTests
         End Try
     End Sub
 End Class
+
+Public Class ResourcesTests
+    <Fact>
+    Public Sub ResourceManagerFindsEmbeddedSet()
+        Assert.NotNull(My.Resources.ResourceManager.GetResourceSet(CultureInfo.InvariantCulture, True, False))
+    End Sub
+End Class
