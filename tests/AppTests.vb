@@ -10,7 +10,7 @@ End Module
 Public Class StartTests
     <Fact>
     Public Sub MainFormShowsMySettings()
-        Using form = DirectCast(CallOn("OnCreateMainForm"), Form1)
+        Using form = DirectCast(CallOn("OnCreateMainForm"), SettingsForm)
             form.Show()
             Assert.Equal("Settings", form.Text)
             Assert.Same(My.Settings, form.PropertyGrid1.SelectedObject)

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form1
+Partial Class SettingsForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -33,13 +33,13 @@ Partial Class Form1
         Me.PropertyGrid1.Size = New System.Drawing.Size(384, 461)
         Me.PropertyGrid1.TabIndex = 0
         '
-        'Form1
+        'SettingsForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(384, 461)
         Me.Controls.Add(Me.PropertyGrid1)
-        Me.Name = "Form1"
+        Me.Name = "SettingsForm"
         Me.Text = "Settings"
         Me.ResumeLayout(False)
 
