@@ -22,28 +22,28 @@ Partial Class SettingsForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.PropertyGrid1 = New System.Windows.Forms.PropertyGrid()
+        Me.SettingsGrid = New System.Windows.Forms.PropertyGrid()
         Me.SuspendLayout()
         '
-        'PropertyGrid1
+        'SettingsGrid
         '
-        Me.PropertyGrid1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.PropertyGrid1.Location = New System.Drawing.Point(0, 0)
-        Me.PropertyGrid1.Name = "PropertyGrid1"
-        Me.PropertyGrid1.Size = New System.Drawing.Size(384, 461)
-        Me.PropertyGrid1.TabIndex = 0
+        Me.SettingsGrid.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SettingsGrid.Location = New System.Drawing.Point(0, 0)
+        Me.SettingsGrid.Name = "SettingsGrid"
+        Me.SettingsGrid.Size = New System.Drawing.Size(384, 461)
+        Me.SettingsGrid.TabIndex = 0
         '
         'SettingsForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(384, 461)
-        Me.Controls.Add(Me.PropertyGrid1)
+        Me.Controls.Add(Me.SettingsGrid)
         Me.Name = "SettingsForm"
         Me.Text = "Settings"
         Me.ResumeLayout(False)
 
     End Sub
 
-    Friend WithEvents PropertyGrid1 As System.Windows.Forms.PropertyGrid
+    Friend WithEvents SettingsGrid As System.Windows.Forms.PropertyGrid
 End Class

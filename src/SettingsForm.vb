@@ -1,6 +1,6 @@
 Public Class SettingsForm
 
     Private Sub SettingsForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        PropertyGrid1.SelectedObject = My.Settings
+        SettingsGrid.SelectedObject = My.Settings
     End Sub
 End Class

@@ -13,7 +13,7 @@ Public Class StartTests
         Using form = DirectCast(CallOn("OnCreateMainForm"), SettingsForm)
             form.Show()
             Assert.Equal("Settings", form.Text)
-            Assert.Same(My.Settings, form.PropertyGrid1.SelectedObject)
+            Assert.Same(My.Settings, form.SettingsGrid.SelectedObject)
         End Using
     End Sub
 End Class
